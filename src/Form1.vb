@@ -1,0 +1,121 @@
+Public Class Form1
+    Public Nombre As Long
+    Public Max As Long = 10
+    Public Nbcoups As Integer = 0
+    Public Temps As Integer = 0
+
+    Private Sub FrmStart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        '🐄Initialisation/démarrage formulaire dans FRMStart-Load 
+        '🐄Création d'un procédure pour une nouvelle partie
+        Randomize()
+        ' Rnd is in [0,1), so this gives 1..Max. With Max = 10, Rnd 0 gives 1 and Rnd 0.99 gives
+        ' 10.
+        Nombre = CInt(Int((Max * Rnd()) + 1))
+    End Sub
+
+
+    Private Sub tbprop_TextChanged(sender As Object, e As EventArgs) Handles tbprop.TextChanged
+        'fonction vide mais si je la delete on a des erreur donc c'est obligatoire.
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        '🐄création bouton de validation de la proposition
+        '🐄et affichage verdicte(trop grand ou trop petit)
+
+        'si le nombre de coups ne vaut RIEN (l'option "parametrer le nombre max de coup n'a pas été activé par l'utilisateur donc pas de limitation de coup
+        If Nbcoups > 1 Then
+            If tbprop.Text = "" Then
+                MessageBox.Show("rentré un nombre!!", "gold number")
+            ElseIf Val(tbprop.Text) > Nombre Then
+                tbverdicte.Text = "trop grand"
+                tbprop.Text = ""
+                ' The label text is converted to a number for the subtraction, so nbTry must
+                ' always hold digits.
+                nbTry.Text = nbTry.Text - 1
+            ElseIf Val(tbprop.Text) < Nombre Then
+                tbverdicte.Text = "trop petit"
+                tbprop.Text = ""
+                nbTry.Text = nbTry.Text - 1
+            Else
+                tbverdicte.Text = "GG WP !"
+                MessageBox.Show("AND IS NAME IS GOLD NUMBER TULUTU TUTULUTU", "gold nimber")
+                tbprop.Text = ""
+                nbTry.Text = nbTry.Text - 1
+            End If
+        Else
+            If tbprop.Text = "" Then
+                MessageBox.Show("rentré un nombre!!", "gold number")
+            ElseIf Val(tbprop.Text) > Nombre Then
+                tbverdicte.Text = "trop grand"
+                tbprop.Text = ""
+                nbTry.Text = nbTry.Text + 1
+
+            ElseIf Val(tbprop.Text) < Nombre Then
+                tbverdicte.Text = "trop petit"
+                tbprop.Text = ""
+                nbTry.Text = nbTry.Text + 1
+            Else
+                tbverdicte.Text = "GG WP !"
+                MessageBox.Show("AND IS NAME IS GOLD NUMBER TULUTU TUTULUTU", "gold nimber")
+                tbprop.Text = ""
+                nbTry.Text = nbTry.Text + 1
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub QuitterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuitterToolStripMenuItem.Click
+        '🐄création d'un bouton de sortie(terminer)
+        End
+    End Sub
+
+    Private Sub SaisirNombreMystèreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaisirNombreMystèreToolStripMenuItem.Click
+        '🐄saisir nb mystére
+        'Permettre a l'utilisateur de choisir le nb mystere
+        'Permettre au developpeur de le rentré a la main
+        'ProgRandomisation
+        Nombre = InputBox("Saisir le Nombre mystère  :", "Gold Number", , , )
+    End Sub
+    Private Sub NouvellePaartieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NouvellePaartieToolStripMenuItem.Click
+        'creation de touche de menu pour créer une nouvelle partie
+        Randomize()
+        ' Uses the current Max, so a new maximum only takes effect from here. nbTry keeps its
+        ' value.
+        Nombre = CInt(Int((Max * Rnd()) + 1))
+        tbverdicte.Text = Nbcoups
+        tbprop.Text = ""
+        tbverdicte.Text = ""
+    End Sub
+
+    Private Sub AProposToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AProposToolStripMenuItem.Click
+        '🐄création d'un menu pour faire apparaitre l'auteur du MATERIEL
+        Form2.Show()
+    End Sub
+
+    Private Sub AugmenterLaBorneMaxToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AugmenterLaBorneMaxToolStripMenuItem.Click
+        ' Cancel returns "", which fails conversion to Long and throws, as does any non-numeric
+        ' entry.
+        Max = InputBox("saisir un nouveau max", "gold number", , , )
+    End Sub
+
+    Private Sub LimitterTempsImpartieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LimitterTempsImpartieToolStripMenuItem.Click
+        'option sous menu pour choisir nb de coups
+        Nbcoups = InputBox("saisir nombre de coup max", "gold number", , , )
+        ' nbTry starts from the limit, and the first branch counts it down.
+        nbTry.Text = Nbcoups
+
+    End Sub
+
+    Private Sub LimitterLeTempsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LimitterLeTempsToolStripMenuItem.Click
+        'option sous menu pour choisir le temps
+        Temps = InputBox("saisir un temps maximum", "gold number", , , )
+
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+    End Sub
+
+
+End Class
