@@ -81,10 +81,10 @@ Public Class Form1
     Private Sub NouvellePaartieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NouvellePaartieToolStripMenuItem.Click
         'creation de touche de menu pour créer une nouvelle partie
         Randomize()
-        ' Uses the current Max, so a new maximum only takes effect from here. nbTry keeps its
-        ' value.
+        ' Uses the current Max, so a new maximum only takes effect from here. nbTry restarts
+        ' from the limit (0 without one).
         Nombre = CInt(Int((Max * Rnd()) + 1))
-        tbverdicte.Text = Nbcoups
+        nbTry.Text = Nbcoups
         tbprop.Text = ""
         tbverdicte.Text = ""
     End Sub

@@ -95,6 +95,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub NouvellePartie_RemetLeCompteurEtLesChamps()
+        Guess(f.Nombre + 1)
+        Guess(f.Nombre + 1)
+        f.Controls("tbprop").Text = "4"
+        Choose("nouvelle partie")
+        Assert.Equal({"", "", "0"}, {Shown("tbprop"), Shown("tbverdicte"), Shown("nbTry")})
+        Choose("limite de coup", "3")
+        Guess(f.Nombre + 1)
+        Choose("nouvelle partie")
+        Assert.Equal("3", Shown("nbTry"))
+    End Sub
+
+    <Fact>
     Public Sub APropos_MontreLeJeuEtSonAuteur()
         Choose("a propos...")
         Dim about = Application.OpenForms("Form2")
