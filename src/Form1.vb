@@ -23,7 +23,7 @@ Public Class Form1
         '🐄et affichage verdicte(trop grand ou trop petit)
 
         'si le nombre de coups ne vaut RIEN (l'option "parametrer le nombre max de coup n'a pas été activé par l'utilisateur donc pas de limitation de coup
-        If Nbcoups > 1 Then
+        If Nbcoups > 0 Then
             If tbprop.Text = "" Then
                 MessageBox.Show("rentré un nombre!!", "gold number")
             ElseIf Val(tbprop.Text) > Nombre Then

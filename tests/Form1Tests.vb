@@ -108,6 +108,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub LimiteDeCoupDe1_DecompteJusquA0()
+        Choose("limite de coup", "1")
+        Assert.Equal("1", Shown("nbTry"))
+        Guess(f.Nombre + 1)
+        Assert.Equal("0", Shown("nbTry"))
+    End Sub
+
+    <Fact>
     Public Sub APropos_MontreLeJeuEtSonAuteur()
         Choose("a propos...")
         Dim about = Application.OpenForms("Form2")
