@@ -38,6 +38,7 @@ Public Class Form1
                 nbTry.Text = nbTry.Text - 1
             Else
                 tbverdicte.Text = "GG WP !"
+                Timer1.Stop()
                 MessageBox.Show("AND IS NAME IS GOLD NUMBER TULUTU TUTULUTU", "gold nimber")
                 tbprop.Text = ""
                 nbTry.Text = nbTry.Text - 1
@@ -56,6 +57,7 @@ Public Class Form1
                 nbTry.Text = nbTry.Text + 1
             Else
                 tbverdicte.Text = "GG WP !"
+                Timer1.Stop()
                 MessageBox.Show("AND IS NAME IS GOLD NUMBER TULUTU TUTULUTU", "gold nimber")
                 tbprop.Text = ""
                 nbTry.Text = nbTry.Text + 1
@@ -87,6 +89,8 @@ Public Class Form1
         nbTry.Text = Nbcoups
         tbprop.Text = ""
         tbverdicte.Text = ""
+        Timer1.Stop()
+        If Temps > 0 Then Timer1.Start()
     End Sub
 
     Private Sub AProposToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AProposToolStripMenuItem.Click
@@ -111,10 +115,15 @@ Public Class Form1
     Private Sub LimitterLeTempsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LimitterLeTempsToolStripMenuItem.Click
         'option sous menu pour choisir le temps
         Temps = InputBox("saisir un temps maximum", "gold number", , , )
+        'Temps est en secondes
+        Timer1.Interval = Temps * 1000
+        Timer1.Start()
 
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Stop()
+        MessageBox.Show("temps écoulé !", "gold number")
     End Sub
 
 

@@ -116,6 +116,20 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub LimiterLeTemps_PrevientUneFoisParPartieNonGagneeATemps()
+        Choose("limitter le temps", "1")
+        Wait(2500)
+        Assert.Equal({"gold number"}, messages)
+        Choose("nouvelle partie")
+        Guess(f.Nombre)
+        Wait(1500)
+        Assert.Equal({"gold number", "gold nimber"}, messages)
+        Choose("nouvelle partie")
+        Wait(1500)
+        Assert.Equal({"gold number", "gold nimber", "gold number"}, messages)
+    End Sub
+
+    <Fact>
     Public Sub APropos_MontreLeJeuEtSonAuteur()
         Choose("a propos...")
         Dim about = Application.OpenForms("Form2")
