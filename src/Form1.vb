@@ -26,6 +26,8 @@ Public Class Form1
         If Nbcoups > 0 Then
             If tbprop.Text = "" Then
                 MessageBox.Show("rentré un nombre!!", "gold number")
+            ElseIf nbTry.Text = "0" Then
+                MessageBox.Show("plus de coups !", "gold number")
             ElseIf Val(tbprop.Text) > Nombre Then
                 tbverdicte.Text = "trop grand"
                 tbprop.Text = ""
@@ -78,7 +80,8 @@ Public Class Form1
         'Permettre a l'utilisateur de choisir le nb mystere
         'Permettre au developpeur de le rentré a la main
         'ProgRandomisation
-        Nombre = InputBox("Saisir le Nombre mystère  :", "Gold Number", , , )
+        Dim saisie = InputBox("Saisir le Nombre mystère  :", "Gold Number", , , )
+        If IsNumeric(saisie) Then Nombre = saisie
     End Sub
     Private Sub NouvellePaartieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NouvellePaartieToolStripMenuItem.Click
         'creation de touche de menu pour créer une nouvelle partie
@@ -99,14 +102,16 @@ Public Class Form1
     End Sub
 
     Private Sub AugmenterLaBorneMaxToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AugmenterLaBorneMaxToolStripMenuItem.Click
-        ' Cancel returns "", which fails conversion to Long and throws, as does any non-numeric
-        ' entry.
-        Max = InputBox("saisir un nouveau max", "gold number", , , )
+        ' Cancel returns "", which, like any non-numeric entry, leaves Max as it is.
+        Dim saisie = InputBox("saisir un nouveau max", "gold number", , , )
+        If IsNumeric(saisie) Then Max = saisie
     End Sub
 
     Private Sub LimitterTempsImpartieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LimitterTempsImpartieToolStripMenuItem.Click
         'option sous menu pour choisir nb de coups
-        Nbcoups = InputBox("saisir nombre de coup max", "gold number", , , )
+        Dim saisie = InputBox("saisir nombre de coup max", "gold number", , , )
+        If Not IsNumeric(saisie) Then Exit Sub
+        Nbcoups = saisie
         ' nbTry starts from the limit, and the first branch counts it down.
         nbTry.Text = Nbcoups
 
@@ -114,10 +119,15 @@ Public Class Form1
 
     Private Sub LimitterLeTempsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LimitterLeTempsToolStripMenuItem.Click
         'option sous menu pour choisir le temps
-        Temps = InputBox("saisir un temps maximum", "gold number", , , )
-        'Temps est en secondes
-        Timer1.Interval = Temps * 1000
-        Timer1.Start()
+        Dim saisie = InputBox("saisir un temps maximum", "gold number", , , )
+        If Not IsNumeric(saisie) Then Exit Sub
+        Temps = saisie
+        'Temps est en secondes, 0 pour aucune limite
+        Timer1.Stop()
+        If Temps > 0 Then
+            Timer1.Interval = Temps * 1000
+            Timer1.Start()
+        End If
 
     End Sub
 

@@ -83,6 +83,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub SaisirNombreMystere_FixeLeNombreAJuger()
         Choose("saisir nombre mystère", "42")
+        Choose("saisir nombre mystère", "")
         Guess("42")
         Assert.Equal("GG WP !", Shown("tbverdicte"))
     End Sub
@@ -90,6 +91,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub AugmenterLaBorneMax_ValentPourLaNouvellePartie()
         Choose("augmenter la borne max", "1")
+        Choose("augmenter la borne max", "abc")
         Choose("nouvelle partie")
         Assert.Equal(1, f.Nombre)
     End Sub
@@ -108,11 +110,15 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub LimiteDeCoupDe1_DecompteJusquA0()
+    Public Sub LimiteDeCoupDe1_DecompteJusquA0PuisRefuse()
         Choose("limite de coup", "1")
         Assert.Equal("1", Shown("nbTry"))
         Guess(f.Nombre + 1)
         Assert.Equal("0", Shown("nbTry"))
+        Choose("limite de coup", "")
+        Guess(f.Nombre)
+        Assert.Equal({"trop grand", "0"}, {Shown("tbverdicte"), Shown("nbTry")})
+        Assert.Equal({"gold number"}, messages)
     End Sub
 
     <Fact>
@@ -125,6 +131,11 @@ Public Class Form1Tests
         Wait(1500)
         Assert.Equal({"gold number", "gold nimber"}, messages)
         Choose("nouvelle partie")
+        Wait(1500)
+        Assert.Equal({"gold number", "gold nimber", "gold number"}, messages)
+        Choose("limitter le temps", "")
+        Choose("nouvelle partie")
+        Choose("limitter le temps", "0")
         Wait(1500)
         Assert.Equal({"gold number", "gold nimber", "gold number"}, messages)
     End Sub
