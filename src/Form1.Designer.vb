@@ -34,7 +34,7 @@ Partial Class Form1
         Me.SaisirNombreMystèreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuitterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LimitterTempsImpartieToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LimiteDeCoupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AugmenterLaBorneMaxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AProposToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.tbverdicte = New System.Windows.Forms.TextBox()
@@ -126,16 +126,16 @@ Partial Class Form1
         '
         'OptionsToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LimitterTempsImpartieToolStripMenuItem, Me.AugmenterLaBorneMaxToolStripMenuItem, Me.LimitterLeTempsToolStripMenuItem})
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LimiteDeCoupToolStripMenuItem, Me.AugmenterLaBorneMaxToolStripMenuItem, Me.LimitterLeTempsToolStripMenuItem})
         Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
         Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(71, 24)
         Me.OptionsToolStripMenuItem.Text = "options"
         '
-        'LimitterTempsImpartieToolStripMenuItem
+        'LimiteDeCoupToolStripMenuItem
         '
-        Me.LimitterTempsImpartieToolStripMenuItem.Name = "LimitterTempsImpartieToolStripMenuItem"
-        Me.LimitterTempsImpartieToolStripMenuItem.Size = New System.Drawing.Size(247, 26)
-        Me.LimitterTempsImpartieToolStripMenuItem.Text = "limite de coup"
+        Me.LimiteDeCoupToolStripMenuItem.Name = "LimiteDeCoupToolStripMenuItem"
+        Me.LimiteDeCoupToolStripMenuItem.Size = New System.Drawing.Size(247, 26)
+        Me.LimiteDeCoupToolStripMenuItem.Text = "limite de coup"
         '
         'AugmenterLaBorneMaxToolStripMenuItem
         '
@@ -206,7 +206,7 @@ Partial Class Form1
     Friend WithEvents SaisirNombreMystèreToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents QuitterToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents OptionsToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents LimitterTempsImpartieToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LimiteDeCoupToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AugmenterLaBorneMaxToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AProposToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents tbverdicte As TextBox

@@ -107,7 +107,7 @@ Public Class Form1
         If IsNumeric(saisie) Then Max = saisie
     End Sub
 
-    Private Sub LimitterTempsImpartieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LimitterTempsImpartieToolStripMenuItem.Click
+    Private Sub LimiteDeCoupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LimiteDeCoupToolStripMenuItem.Click
         'option sous menu pour choisir nb de coups
         Dim saisie = InputBox("saisir nombre de coup max", "gold number", , , )
         If Not IsNumeric(saisie) Then Exit Sub
