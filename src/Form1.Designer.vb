@@ -30,7 +30,7 @@ Partial Class Form1
         Me.nbTry = New System.Windows.Forms.Label()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FichierToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NouvellePaartieToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NouvellePartieToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaisirNombreMystèreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuitterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -101,16 +101,16 @@ Partial Class Form1
         '
         'FichierToolStripMenuItem
         '
-        Me.FichierToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NouvellePaartieToolStripMenuItem, Me.SaisirNombreMystèreToolStripMenuItem, Me.QuitterToolStripMenuItem})
+        Me.FichierToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NouvellePartieToolStripMenuItem, Me.SaisirNombreMystèreToolStripMenuItem, Me.QuitterToolStripMenuItem})
         Me.FichierToolStripMenuItem.Name = "FichierToolStripMenuItem"
         Me.FichierToolStripMenuItem.Size = New System.Drawing.Size(62, 24)
         Me.FichierToolStripMenuItem.Text = "fichier"
         '
-        'NouvellePaartieToolStripMenuItem
+        'NouvellePartieToolStripMenuItem
         '
-        Me.NouvellePaartieToolStripMenuItem.Name = "NouvellePaartieToolStripMenuItem"
-        Me.NouvellePaartieToolStripMenuItem.Size = New System.Drawing.Size(229, 26)
-        Me.NouvellePaartieToolStripMenuItem.Text = "nouvelle partie"
+        Me.NouvellePartieToolStripMenuItem.Name = "NouvellePartieToolStripMenuItem"
+        Me.NouvellePartieToolStripMenuItem.Size = New System.Drawing.Size(229, 26)
+        Me.NouvellePartieToolStripMenuItem.Text = "nouvelle partie"
         '
         'SaisirNombreMystèreToolStripMenuItem
         '
@@ -202,7 +202,7 @@ Partial Class Form1
     Friend WithEvents nbTry As Label
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents FichierToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents NouvellePaartieToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NouvellePartieToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents SaisirNombreMystèreToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents QuitterToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents OptionsToolStripMenuItem As ToolStripMenuItem

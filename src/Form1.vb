@@ -83,7 +83,7 @@ Public Class Form1
         Dim saisie = InputBox("Saisir le Nombre mystère  :", "Gold Number", , , )
         If IsNumeric(saisie) Then Nombre = saisie
     End Sub
-    Private Sub NouvellePaartieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NouvellePaartieToolStripMenuItem.Click
+    Private Sub NouvellePartieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NouvellePartieToolStripMenuItem.Click
         'creation de touche de menu pour créer une nouvelle partie
         Randomize()
         ' Uses the current Max, so a new maximum only takes effect from here. nbTry restarts
