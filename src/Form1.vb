@@ -5,8 +5,8 @@ Public Class Form1
     Public Temps As Integer = 0
 
     Private Sub FrmStart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        '🐄Initialisation/démarrage formulaire dans FRMStart-Load 
-        '🐄Création d'un procédure pour une nouvelle partie
+        'Initialisation/démarrage formulaire dans FRMStart-Load 
+        'Création d'un procédure pour une nouvelle partie
         Randomize()
         ' Rnd is in [0,1), so this gives 1..Max. With Max = 10, Rnd 0 gives 1 and Rnd 0.99 gives
         ' 10.
@@ -19,8 +19,8 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        '🐄création bouton de validation de la proposition
-        '🐄et affichage verdicte(trop grand ou trop petit)
+        'création bouton de validation de la proposition
+        'et affichage verdicte(trop grand ou trop petit)
 
         'si le nombre de coups ne vaut RIEN (l'option "parametrer le nombre max de coup n'a pas été activé par l'utilisateur donc pas de limitation de coup
         If Nbcoups > 0 Then
@@ -71,12 +71,12 @@ Public Class Form1
     End Sub
 
     Private Sub QuitterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuitterToolStripMenuItem.Click
-        '🐄création d'un bouton de sortie(terminer)
+        'création d'un bouton de sortie(terminer)
         End
     End Sub
 
     Private Sub SaisirNombreMystèreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaisirNombreMystèreToolStripMenuItem.Click
-        '🐄saisir nb mystére
+        'saisir nb mystére
         'Permettre a l'utilisateur de choisir le nb mystere
         'Permettre au developpeur de le rentré a la main
         'ProgRandomisation
@@ -97,7 +97,7 @@ Public Class Form1
     End Sub
 
     Private Sub AProposToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AProposToolStripMenuItem.Click
-        '🐄création d'un menu pour faire apparaitre l'auteur du MATERIEL
+        'création d'un menu pour faire apparaitre l'auteur du MATERIEL
         Form2.Show()
     End Sub
 
